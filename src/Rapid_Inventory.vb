@@ -1,0 +1,12 @@
+Imports System.Data.OleDb
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.CrystalReports.Engine
+Imports System.ServiceModel
+Imports System.Security.Cryptography
+''' <summary>
+''' Declares no members, so the imports above add nothing here.
+''' </summary>
+Public Class Rapid_Inventory
+
+
+End Class

@@ -1,0 +1,5 @@
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.CrystalReports.Engine
+Module rapid_inventory_crystal_report
+
+End Module
