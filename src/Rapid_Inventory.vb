@@ -6,7 +6,7 @@ Imports System.Security.Cryptography
 ''' <summary>
 ''' Declares no members, so the imports above add nothing here.
 ''' </summary>
-Public Class Rapid_Inventory
+Public Class RapidInventory
 
 
 End Class

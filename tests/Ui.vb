@@ -1,0 +1,75 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+Imports System.Reflection
+
+' Every test starts in a fresh folder, so the program creates a new database there, and answers
+' the program's message boxes as a user would, keeping their texts.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public MustInherit Class Ui
+    Implements IDisposable
+
+    Protected ReadOnly Messages As New List(Of String)
+    ' The answer given to the next Yes/No question.
+    Protected Answer As DialogResult = DialogResult.Yes
+    Private ReadOnly watcher As New Timer With {.Interval = 20}
+    Private ReadOnly home As String = Environment.CurrentDirectory
+
+    Protected Sub New()
+        Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "rapidinv-" & Guid.NewGuid().ToString("N"))).FullName
+        AddHandler watcher.Tick, AddressOf AnswerBoxes
+        watcher.Start()
+    End Sub
+
+    Private Sub AnswerBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
+            Dim t As Type = f.GetType()
+            Messages.Add(CStr(t.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            Dim buttons As MessageBoxButtons = CType(t.GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons)
+            f.DialogResult = If(buttons = MessageBoxButtons.YesNo, Answer, DialogResult.OK)
+        Next
+    End Sub
+
+    ' The last message box's text.
+    Protected ReadOnly Property LastMessage As String
+        Get
+            Return If(Messages.Count = 0, Nothing, Messages(Messages.Count - 1))
+        End Get
+    End Property
+
+    Protected Function Open(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' A key pressed in a control, as the user presses it.
+    Protected Shared Sub Press(ByVal c As Control, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New KeyEventArgs(key)})
+    End Sub
+
+    ' A statement run straight on the store, for what a test arranges or reads back; the program
+    ' creates the store first. Dates go in as the store keeps them.
+    Protected Shared Function Sql(ByVal text As String, ParamArray values As Object()) As Object
+        Call New Utilities().GetFirmName()
+        Using con As New SqliteConnection("Data Source=RapidInv.mdb")
+            con.Open()
+            Dim cmd As New SqliteCommand(text, con)
+            For Each v As Object In values
+                cmd.Parameters.Add(New SqliteParameter With {.Value = If(TypeOf v Is Date, CDate(v).ToString("yyyy-MM-dd HH:mm:ss"), v)})
+            Next
+            If text.TrimStart().StartsWith("select", StringComparison.OrdinalIgnoreCase) Then Return cmd.ExecuteScalar()
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        watcher.Dispose()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Environment.CurrentDirectory = home
+    End Sub
+End Class
