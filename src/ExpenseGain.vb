@@ -24,7 +24,7 @@ Public Class ExpenseGain
             Case "Expense"
                 Panel10.Enabled = True
                 txtexpdesc.Clear()
-                expdate.Text = Date.Today.Date
+                expdate.Value = Date.Today.Date
                 txtexpamt.Clear()
                 Panel10.Focus()
                 ' Focusing txtexpdesc fires its Enter handler, which opens the group suggestion
@@ -38,7 +38,7 @@ Public Class ExpenseGain
             Case "Gain"
                 Panel4.Enabled = True
                 txtgaindesc.Clear()
-                gaindate.Text = Date.Today.Date
+                gaindate.Value = Date.Today.Date
                 txtgainamt.Clear()
                 Panel4.Focus()
                 txtgaindesc.Focus()
@@ -443,7 +443,7 @@ Public Class ExpenseGain
         lblexpenseaction.Text = "New"
         Panel10.Enabled = True
         txtexpdesc.Clear()
-        expdate.Text = System.DateTime.Now.Date
+        expdate.Value = System.DateTime.Now.Date
         txtexpamt.Clear()
         txtexpdesc.Focus()
     End Sub
@@ -639,7 +639,7 @@ Public Class ExpenseGain
         lblgnaction.Text = "New"
         Panel4.Enabled = True
         txtgaindesc.Clear()
-        gaindate.Text = DateTime.Now.Date
+        gaindate.Value = DateTime.Now.Date
         txtgainamt.Clear()
         txtgaindesc.Focus()
     End Sub
