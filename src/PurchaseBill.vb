@@ -150,7 +150,7 @@ Public Class PurchaseBill
         txtname.Clear()
         txtaddress.Clear()
         txtbillno.Clear()
-        billdate.Text = Date.Today.Date
+        billdate.Value = Date.Today.Date
         dgbilldetails.Rows.Clear()
         txtgoods.Clear()
         txtsrno.Clear()

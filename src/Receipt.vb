@@ -263,7 +263,7 @@ Public Class Receipt
             dr = cmd.ExecuteReader
             Do While dr.Read
                 txtreceiptno.Text = dr.Item(0).ToString
-                receiptdate.Text = dr.Item(1).ToString
+                receiptdate.Value = dr.Item(1)
                 txtpaidamt.Text = dr.Item(2).ToString
                 cbmode.SelectedItem = dr.Item(3).ToString
                 txtremark.Text = dr.Item(4).ToString
@@ -290,7 +290,7 @@ Public Class Receipt
         txttotalpaid.Clear()
         txttotaldue.Clear()
         txtreceiptno.Clear()
-        receiptdate.Text = Today
+        receiptdate.Value = Today
         txtpaidamt.Clear()
         cbmode.SelectedIndex = -1
         txtremark.Clear()

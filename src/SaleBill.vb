@@ -72,7 +72,7 @@ Public Class SaleBill
         txtbuy.Clear()
         txtname.Clear()
         txtbillno.Text = uti.GetNextBillNo().ToString
-        billdate.Text = Date.Today.Date
+        billdate.Value = Date.Today.Date
         ' lblaction is left as it is; callers set it after clearing.
         dgbilldetails.Rows.Clear()
         txtgoods.Clear()
@@ -322,6 +322,9 @@ Public Class SaleBill
             con.Open()
             dr = cmd.ExecuteReader
             While dr.Read
+                ' Each matching row gets a new grid row inserted at index 0, which is then
+                ' written, so row 0 is always the line just added.
+                dgbilldetails.Rows.Insert(0)
                 dgbilldetails(0, 0).Value = dr(0).ToString
                 dgbilldetails(6, 0).Value = dr(1).ToString
                 dgbilldetails(3, 0).Value = dr(2).ToString
@@ -348,9 +351,6 @@ Public Class SaleBill
                 dgbilldetails(8, 0).Value = Math.Round(((CDbl(dgbilldetails(1, 0).Value) * CDbl(txtqty.Text)) - amt), 2, MidpointRounding.AwayFromZero)
                 dgbilldetails(9, 0).Value = lblrate.Text
                 dgbilldetails(10, 0).Value = txtsrno.Text
-                ' Each matching row is written into grid row 0, then a new row is inserted at
-                ' index 0, which pushes the written row down.
-                dgbilldetails.Rows.Insert(0)
             End While
             con.Close()
             dr.Close()
@@ -664,6 +664,7 @@ nullreceipt:
             con.Open()
             dr = cmd.ExecuteReader
             While dr.Read
+                dgbilldetails.Rows.Insert(0)
                 dgbilldetails(0, 0).Value = dr(0).ToString
                 dgbilldetails(1, 0).Value = dr(1).ToString
                 dgbilldetails(2, 0).Value = dr(2).ToString
@@ -678,7 +679,6 @@ nullreceipt:
                 ' Keys of goods already on the bill go to listremovegoods so they stay out of the
                 ' pick list during an edit.
                 listremovegoods.Items.Add(dr(0).ToString & "|" & dr(9).ToString & "|" & dr(10).ToString)
-                dgbilldetails.Rows.Insert(0)
             End While
             con.Close()
         Catch ex As Exception
