@@ -4,7 +4,7 @@
 Public Class About
 
     Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lbltitle.Text = My.Application.Info.Title
+        lbltitle.Text = My.Application.Info.ProductName
         lblversion.Text = "Version " & My.Application.Info.Version.ToString(3)
     End Sub
 

@@ -185,7 +185,7 @@ Public Class Main
     ''' Closing the main window ends the whole application, not just this form.
     ''' </summary>
     Private Sub Main_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub OtherExpenseGainToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtherExpenseGainToolStripMenuItem1.Click

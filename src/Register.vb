@@ -92,7 +92,7 @@ Public Class Register
     Private Sub Register_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Any close, including the one after registering, exits the application unless lbl.Text is
         ' "Register".
-        If Not lbl.Text = "Register" Then
+        If Not lbl.Text = "Register" And e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
         End If
     End Sub

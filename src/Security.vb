@@ -48,7 +48,7 @@ Public Class Security
     End Function
     Sub WriteIntoReg(ByVal num As String)
         Dim registrykey As RegistryKey
-        registrykey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Microsoft\\RapidInv", True)
+        registrykey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\RapidInv", True)
         Try
             registrykey.SetValue("Num", StrReverse(num))
             registrykey.Close()
@@ -60,7 +60,7 @@ Public Class Security
         Dim serverNum As String = Nothing
         ReadAndCompare = True
         Dim registrykey As RegistryKey
-        registrykey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Microsoft\\RapidInv")
+        registrykey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\RapidInv")
         Dim pcNum As String
         Try
             pcNum = registrykey.GetValue("Num")

@@ -38,6 +38,9 @@ Public Module LicenceServer
                 body = "<s:Fault><faultcode>s:Server</faultcode><faultstring>" & operation & " refused by the licence server.</faultstring></s:Fault>"
         End Select
         Dim bytes As Byte() = Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""utf-8""?><s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body>" & body & "</s:Body></s:Envelope>")
+        ' Each answer closes its connection: a client on Mono, calling from a window, can wait in vain
+        ' for an answer on a kept-alive connection.
+        context.Response.KeepAlive = False
         context.Response.ContentType = "text/xml; charset=utf-8"
         context.Response.ContentLength64 = bytes.Length
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)
