@@ -49,7 +49,6 @@ Public Class LicenceTests
             Catch ex As ObjectDisposedException
             End Try
         End Using
-        Application.DoEvents() ' takes up the quit that Application.Exit leaves for the next test
         shownNum = num
     End Function
 

@@ -86,6 +86,5 @@ Public Class MainTests
         Dim other As Login = Open(Of Login)()
         g.Close()
         Assert.True(other.IsDisposed)
-        Application.DoEvents() ' takes up the quit that Application.Exit leaves for the next test
     End Sub
 End Class

@@ -70,6 +70,8 @@ Public MustInherit Class Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
+        ' Takes up the quit that an Application.Exit leaves behind, before the next test.
+        Application.DoEvents()
         Environment.CurrentDirectory = home
     End Sub
 End Class
