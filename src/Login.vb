@@ -7,8 +7,12 @@ Public Class Login
 
     Private Sub btnlogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlogin.Click
         If uti.IsLoginValid(txtid.Text, txtpwd.Text) Then
-            Dim a As New Main
-            a.Show()
+            Try
+                Dim a As New Main
+                a.Show()
+            Catch ex As ObjectDisposedException
+                ' The trial check in Main's load ended the program before the window showed.
+            End Try
             Me.Close()
         Else
             MsgBox("Invalid ID or Password", MsgBoxStyle.Critical)
