@@ -271,7 +271,7 @@ Namespace Global.System.Data.OleDb
                         Dim row As DataRow = table.NewRow()
                         For i As Integer = 0 To r.FieldCount - 1
                             Dim name As String = r.GetName(i)
-                            If Not table.Columns.Contains(name) Then table.Columns.Add(name, r(i).GetType())
+                            If Not table.Columns.Contains(name) Then table.Columns.Add(name, If(IsDBNull(r(i)), GetType(Object), r(i).GetType()))
                             row(name) = r(i)
                         Next
                         table.Rows.Add(row)
