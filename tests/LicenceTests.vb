@@ -1,7 +1,7 @@
 Imports Microsoft.Win32
 
 ' The trial check, the registration window, Surrender License and Security's rules, against the
-' licence-server stand-in (started once, in this process) and Mono's registry emulation.
+' licence-server stand-in (started once, in its own process) and Mono's registry emulation.
 Public Class LicenceTests
     Inherits Ui
     Implements IDisposable
@@ -10,10 +10,19 @@ Public Class LicenceTests
     Private Const Refusal As String = "This licence server refuses every request: no licence can be issued here."
     Private Const NoFirm As String = "Please insert following details in Firm" & vbNewLine & "-Firm Name" & vbNewLine & "-Email Address"
 
+    ' The server runs in its own process, as the README's start command runs it.
     Shared Sub New()
-        Dim t As New Threading.Thread(Sub() LicenceServer.Serve("http://127.0.0.1:8733/")) With {.IsBackground = True}
-        t.Start()
-        Threading.Thread.Sleep(300)
+        Dim server As Process = Process.Start(New ProcessStartInfo("mono", """" & GetType(LicenceServer).Assembly.Location & """") With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() server.Kill()
+        For i As Integer = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", 8733)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
     End Sub
 
     ' The key as the program's setup leaves it: present, with no number yet.
