@@ -12,7 +12,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
 
         Friend Db As SqliteConnection
         Private ReadOnly source As String
@@ -44,10 +43,6 @@ Namespace Global.System.Data.OleDb
             Using c As New SqliteCommand(sql, Db)
                 c.ExecuteNonQuery()
             End Using
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 
