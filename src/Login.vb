@@ -11,7 +11,10 @@ Public Class Login
                 Dim a As New Main
                 a.Show()
             Catch ex As ObjectDisposedException
-                ' The trial check in Main's load ended the program before the window showed.
+                ' The trial check in Main's load ended the program before the window showed. Its
+                ' Application.Exit, when called from the Register window's modal loop, is lost on
+                ' Mono, so the program is ended here.
+                End
             End Try
             Me.Close()
         Else

@@ -71,13 +71,26 @@ Public Class LicenceTests
         Assert.Empty(Messages)
     End Sub
 
+    ' The program as a user runs it: the login opens Main, the Register window shows, and closing
+    ' that window ends the program.
     <Fact>
     Public Sub TrialPassedUnregisteredShowsRegisterAndEnds()
         Sql("insert into [Exp] values (?)", Today)
-        Dim shown As String = Nothing
-        OpenMain(shown)
-        Assert.Equal(CStr(Sql("select Num from [Security]")), shown)
-        Assert.All(Application.OpenForms.Cast(Of Form), Sub(x) Assert.True(x.IsDisposed))
+        Dim program As Process = StartProgram()
+        Try
+            Assert.NotNull(FindWindow("Rapid Inventory - Login"))
+            TypeKeys("type admin")
+            TypeKeys("key Tab")
+            TypeKeys("type admin")
+            TypeKeys("key Return")
+            Dim reg As String = FindWindow("Register")
+            Assert.NotNull(reg)
+            Assert.Equal("Lock", Sql("select Status from [Security]"))
+            CloseWindow(reg)
+            Assert.True(program.WaitForExit(10000))
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
     End Sub
 
     <Fact>

@@ -44,17 +44,9 @@ Public Class StartProcessTests
     ' The program as a user starts it: the splash screen, then the login window.
     <Fact>
     Public Sub StartsToTheLogin()
-        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & GetType(Login).Assembly.Location & """") With {.UseShellExecute = False})
+        Dim program As Process = StartProgram()
         Try
-            Dim shown As Boolean = False
-            For i As Integer = 1 To 150
-                Dim search As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name ""Rapid Inventory - Login""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                search.WaitForExit()
-                shown = search.ExitCode = 0
-                If shown Then Exit For
-                Threading.Thread.Sleep(200)
-            Next
-            Assert.True(shown)
+            Assert.NotNull(FindWindow("Rapid Inventory - Login"))
             Assert.False(program.HasExited)
         Finally
             program.Kill()
