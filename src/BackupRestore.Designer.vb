@@ -41,7 +41,7 @@ Partial Class BackupRestore
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.FileName = "RapidInv.mdb"
+        Me.SaveFileDialog1.FileName = "RapidInvBackup.mdb"
         Me.SaveFileDialog1.Filter = "Backup (*.mdb)|*.mdb"
         '
         'OpenFileDialog1

@@ -183,9 +183,11 @@ Public Class MasterTests
     Public Sub BackedUpAndRestored()
         Sql("insert into Dealer(DealerName) values('Mohan')")
         Dim f As BackupRestore = Open(Of BackupRestore)()
-        Dim copy As String = Path.GetFullPath("copy.mdb")
+        ' Taken as the save dialog offers it, in the working folder: the store stays whole.
+        Dim copy As String = Path.GetFullPath(f.SaveFileDialog1.FileName)
         f.Backup(copy)
         Assert.Equal("Backup Successfully Taken!!", LastMessage)
+        Assert.Equal("Mohan", Sql("select DealerName from Dealer"))
         Sql("delete from Dealer")
         Answer = DialogResult.No
         f.Restore(copy)
