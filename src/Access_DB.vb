@@ -19,8 +19,12 @@ Module Access_DB
     Sub execCommand(ByVal qry As String)
         oleCmd = New OleDbCommand(qry, oleCon)
         oleCon.Open()
-        oleCmd.ExecuteNonQuery()
-        oleCon.Close()
+        ' Closed even when the statement fails, so the shared connection can open again.
+        Try
+            oleCmd.ExecuteNonQuery()
+        Finally
+            oleCon.Close()
+        End Try
     End Sub
 
     'Insert/Update db table by sql and parameters
@@ -30,22 +34,28 @@ Module Access_DB
         If prm.Count > 0 Then
             oleCon.Open()
             oleCmd.Parameters.AddRange(prm.ToArray)
-            oleCmd.ExecuteNonQuery()
-            oleCon.Close()
+            Try
+                oleCmd.ExecuteNonQuery()
+            Finally
+                oleCon.Close()
+            End Try
         End If
     End Sub
 
     'for scalar value (normally count)
-    Sub execScalar(ByVal sel As String, ByVal prm As List(Of OleDbParameter))
+    Function execScalar(ByVal sel As String, ByVal prm As List(Of OleDbParameter)) As Object
         oleCmd = New OleDbCommand(sel, oleCon)
         oleCon.Open()
         ' Unlike execCommand, the query runs even when the list is empty.
         If prm.Count > 0 Then
             oleCmd.Parameters.AddRange(prm.ToArray)
         End If
-        oleCmd.ExecuteScalar()
-        oleCon.Close()
-    End Sub
+        Try
+            Return oleCmd.ExecuteScalar()
+        Finally
+            oleCon.Close()
+        End Try
+    End Function
 #End Region
 
 #Region "print"
@@ -57,7 +67,7 @@ Module Access_DB
         Dim da As New OleDbDataAdapter(sel, oleCon)
         Dim ds As New DataSet()
         da.Fill(ds, tbl)
-
+        AccessDataSet = ds
     End Sub
 
 End Module

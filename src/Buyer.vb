@@ -43,6 +43,8 @@ Public Class Buyer
             txtvat.Text = Nothing
             txtcontactno.Text = Nothing
             listbuyer.SelectedIndex = -1
+            ' The removed name can no longer be edited, so Save inserts what is typed next.
+            lblaction.Text = "New"
         End If
     End Sub
 

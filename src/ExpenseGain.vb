@@ -119,10 +119,10 @@ Public Class ExpenseGain
 
     Private Sub txtexpgroup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtexpgroup.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' listexpgroup is filtered with the typed text as a prefix, so any group starting with
-            ' that text counts as existing. For example, typing "Tra" while "Travel" is stored is
-            ' refused.
-            If listexpgroup.Items.Count > 0 Then
+            ' listexpgroup is filtered with the typed text as a prefix, so only a group of exactly
+            ' that name counts as existing. For example, "Tra" may be added while "Travel" is
+            ' stored.
+            If listexpgroup.Items.Contains(txtexpgroup.Text) Then
                 MsgBox("Group already exists!!", MsgBoxStyle.Critical)
             Else
                 If lblexpaction.Text = "New" Then
@@ -171,7 +171,7 @@ Public Class ExpenseGain
         ' match their order in the SQL.
         cmd = New OleDbCommand("Update [" + group + "] SET GroupName=@name where GroupName=@temp", con)
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = name
-        cmd.Parameters.Add("@temp", OleDbType.VarChar).Value = temp
+        cmd.Parameters.Add("@temp", OleDbType.VarChar).Value = temp(group)
         Try
             con.Open()
             cmd.ExecuteNonQuery()
@@ -192,16 +192,16 @@ Public Class ExpenseGain
     End Sub
 
     ''' <summary>
-    ''' Shared, so one value serves both the expense and the gain group edits. It holds the name as
-    ''' it was before editing and is set by whichever edit button ran last. UpdateGroup reads it.
+    ''' Holds, for each group table, the name as it was before editing, so an expense group edit
+    ''' and a gain group edit keep their own. The edit buttons set it and UpdateGroup reads it.
     ''' </summary>
-    Shared temp As String
+    Shared temp As New Hashtable
 
     Private Sub btneditexpgroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btneditexpgroup.Click
         If listexpgroup.SelectedIndex <> -1 Then
             lblexpaction.Text = "Edit"
             txtexpgroup.Text = listexpgroup.SelectedItem
-            temp = txtexpgroup.Text
+            temp("ExpGroup") = txtexpgroup.Text
         End If
     End Sub
 
@@ -244,7 +244,7 @@ Public Class ExpenseGain
 
     Private Sub txtgaingroup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtgaingroup.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If listgngroup.Items.Count > 0 Then
+            If listgngroup.Items.Contains(txtgaingroup.Text) Then
                 MsgBox("Group already exists!!", MsgBoxStyle.Critical)
             Else
                 If lblgainaction.Text = "New" Then
@@ -281,7 +281,7 @@ Public Class ExpenseGain
         If listgngroup.SelectedIndex <> -1 Then
             lblgainaction.Text = "Edit"
             txtgaingroup.Text = listgngroup.SelectedItem
-            temp = txtgaingroup.Text
+            temp("GainGroup") = txtgaingroup.Text
         End If
     End Sub
 
@@ -386,10 +386,10 @@ Public Class ExpenseGain
 
     Function IsPageValid_Exp()
         ' In VB a string compares equal to Nothing when it is empty, so an empty field fails. A
-        ' field holding only spaces passes.
+        ' field holding only spaces passes. The amount must be a number.
         If txtexpdesc.Text = Nothing Then
             Return False
-        ElseIf txtexpamt.Text = Nothing Then
+        ElseIf txtexpamt.Text = Nothing Or Not IsNumeric(txtexpamt.Text) Then
             Return False
         Else
             Return True
@@ -406,8 +406,8 @@ Public Class ExpenseGain
         ' This matches the equality test in ListExpGain.
         cmd.Parameters.Add("@trdate", OleDbType.Date).Value = expdate.Text
         cmd.Parameters.Add("@remark", OleDbType.VarChar).Value = txtexpremark.Text
-        ' CDbl runs while the parameter is built, before the Try. A non-numeric amount therefore
-        ' throws here and is not caught by this method.
+        ' CDbl runs while the parameter is built, before the Try, so a non-numeric amount would
+        ' throw here; IsPageValid_Exp keeps such an amount out.
         cmd.Parameters.Add("@amt", OleDbType.Double).Value = CDbl(txtexpamt.Text)
         Try
             con.Open()
@@ -445,6 +445,7 @@ Public Class ExpenseGain
         txtexpdesc.Clear()
         expdate.Value = System.DateTime.Now.Date
         txtexpamt.Clear()
+        txtexpremark.Clear()
         txtexpdesc.Focus()
     End Sub
 
@@ -467,12 +468,11 @@ Public Class ExpenseGain
             ' The entry fields stay disabled until the add or edit button enables them again.
             Panel10.Enabled = False
             ' Parses the row format from ListExpGain. For "Rent|1500->12|Shop", the first "|" ends
-            ' the description, the first "-" ends the amount, ">" starts the key and the next "|"
-            ' starts the remark. This relies on the description holding no "|" and the amount
-            ' holding no "-".
+            ' the description, "->" ends the amount, ">" starts the key and the next "|" starts
+            ' the remark. This relies on the description holding no "|".
             txtexpdesc.Text = str.Substring(0, str.IndexOf("|"))
             str = str.Substring(str.IndexOf("|") + 1, str.Length - str.IndexOf("|") - 1)
-            txtexpamt.Text = str.Substring(0, str.IndexOf("-"))
+            txtexpamt.Text = str.Substring(0, str.IndexOf("->"))
             str = str.Substring(str.IndexOf(">") + 1, str.Length - str.IndexOf(">") - 1)
             lblexpsrno.Text = str.Substring(0, str.IndexOf("|"))
             txtexpremark.Text = str.Substring(str.IndexOf("|") + 1, str.Length - str.IndexOf("|") - 1)
@@ -575,7 +575,7 @@ Public Class ExpenseGain
     Function IsPageValid_Gain()
         If txtgaindesc.Text = Nothing Then
             Return False
-        ElseIf txtgainamt.Text = Nothing Then
+        ElseIf txtgainamt.Text = Nothing Or Not IsNumeric(txtgainamt.Text) Then
             Return False
         Else
             Return True
@@ -641,6 +641,7 @@ Public Class ExpenseGain
         txtgaindesc.Clear()
         gaindate.Value = DateTime.Now.Date
         txtgainamt.Clear()
+        txtgainremark.Clear()
         txtgaindesc.Focus()
     End Sub
 
@@ -670,9 +671,8 @@ Public Class ExpenseGain
             Panel4.Enabled = False
             txtgaindesc.Text = str.Substring(0, str.IndexOf("|"))
             str = str.Substring(str.IndexOf("|") + 1, str.Length - str.IndexOf("|") - 1)
-            ' Same parse as the Expense list: the first "-" ends the amount and ">" starts the
-            ' key.
-            txtgainamt.Text = str.Substring(0, str.IndexOf("-"))
+            ' Same parse as the Expense list: "->" ends the amount and ">" starts the key.
+            txtgainamt.Text = str.Substring(0, str.IndexOf("->"))
             str = str.Substring(str.IndexOf(">") + 1, str.Length - str.IndexOf(">") - 1)
             lblgainsrno.Text = str.Substring(0, str.IndexOf("|"))
             txtgainremark.Text = str.Substring(str.IndexOf("|") + 1, str.Length - str.IndexOf("|") - 1)

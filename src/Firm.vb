@@ -4,9 +4,15 @@ Public Class Firm
     Dim con As OleDbConnection
     Dim cmd As OleDbCommand
     Dim uti As New Utilities
+    ''' <summary>
+    ''' The stored logo, read by GetFirmDetails, so that a save without browsing keeps it.
+    ''' </summary>
+    Dim logo As Object = DBNull.Value
     Public Sub RemoveFirmDetails()
-        con = New OleDbConnection(uti.DBStr)
-        cmd = New OleDbCommand("Delete from [Firm]", con)
+        ' A connection and command of its own, so that btnsave's insert, built before this runs,
+        ' is left as it is.
+        Dim con As New OleDbConnection(uti.DBStr)
+        Dim cmd As New OleDbCommand("Delete from [Firm]", con)
         Try
             con.Open()
             cmd.ExecuteNonQuery()
@@ -21,14 +27,11 @@ Public Class Firm
         If IsPageValid() = True Then
             Dim qry As String
             Dim bytes As Byte()
-            ' Deletes every row first, so the insert below leaves one record, always with FirmId
-            ' 1.
-            Call RemoveFirmDetails()
             'For saving without logo
             If txtlogo.Text = Nothing Then
                 ' OLE DB binds parameters by position, not by name, so the Parameters.Add order
-                ' must match the column list.
-                qry = "Insert into [Firm](FirmId,FirmName,Address,VATNo,CSTNo,Jurisdiction,ContactNo,Email) values(@id,@name,@address,@vat,@cst,@juri,@no,@mail)"
+                ' must match the column list. The stored logo is kept.
+                qry = "Insert into [Firm](FirmId,FirmName,Address,VATNo,CSTNo,Jurisdiction,ContactNo,Email,Logo) values(@id,@name,@address,@vat,@cst,@juri,@no,@mail,@logo)"
                 con = New OleDbConnection(uti.DBStr)
                 cmd = New OleDbCommand(qry, con)
                 cmd.Parameters.Add("@id", OleDbType.Integer).Value = "1"
@@ -39,10 +42,18 @@ Public Class Firm
                 cmd.Parameters.Add("@juri", OleDbType.VarChar).Value = txtjuri.Text
                 cmd.Parameters.Add("@no", OleDbType.VarChar).Value = txtno.Text
                 cmd.Parameters.Add("@mail", OleDbType.VarChar).Value = txtmail.Text
+                cmd.Parameters.Add("@logo", OleDbType.Binary).Value = logo
 
             Else
             Dim path As String = txtlogo.Text
-            Dim fs As New FileStream(path, FileMode.Open, FileAccess.Read)
+            Dim fs As FileStream
+            ' A logo file that cannot be opened is reported, and the firm is left as it is.
+            Try
+                fs = New FileStream(path, FileMode.Open, FileAccess.Read)
+            Catch ex As Exception
+                MsgBox(ex.ToString)
+                Exit Sub
+            End Try
             Dim sr As New StreamReader(fs)
             ' The upper bound is Length - 1, so the array holds exactly Length bytes; a 2048-byte
             ' file gives indices 0 to 2047. CInt overflows on files of 2 GB or more.
@@ -64,7 +75,11 @@ Public Class Firm
             cmd.Parameters.Add("@no", OleDbType.VarChar).Value = txtno.Text
             cmd.Parameters.Add("@mail", OleDbType.VarChar).Value = txtmail.Text
             cmd.Parameters.Add("@logo", OleDbType.Binary, CInt(fs.Length)).Value = bytes
+            sr.Close()
             End If
+            ' Deletes every row just before the insert, so the insert leaves one record, always
+            ' with FirmId 1.
+            Call RemoveFirmDetails()
             Try
                 con.Open()
                 cmd.ExecuteNonQuery()
@@ -83,9 +98,9 @@ Public Class Firm
     End Sub
     Public Sub GetFirmDetails()
         con = New OleDbConnection(uti.DBStr)
-        ' Logo is not read back, so txtlogo starts empty and a save without browsing inserts the
-        ' row without a logo.
-        cmd = New OleDbCommand("Select FirmId, FirmName, Address, VATNo, CSTNo, Jurisdiction, ContactNo, Email from [Firm]", con)
+        ' txtlogo starts empty; the stored logo is kept aside, and a save without browsing
+        ' inserts the row with it.
+        cmd = New OleDbCommand("Select FirmId, FirmName, Address, VATNo, CSTNo, Jurisdiction, ContactNo, Email, Logo from [Firm]", con)
         Try
             Dim reader As OleDbDataReader
             con.Open()
@@ -101,6 +116,7 @@ Public Class Firm
                 txtjuri.Text = reader(5).ToString
                 txtno.Text = reader(6).ToString
                 txtmail.Text = reader(7).ToString
+                logo = reader(8)
             End While
             con.Close()
         Catch ex As Exception

@@ -138,8 +138,8 @@ Public Class Goods
                 MsgBox("Current stock: " & gstock.ToString & vbNewLine & vbNewLine & "Cannot remove this Item!!!", vbInformation)
             Else
                 If MessageBox.Show("Do you really want to remove this Good?", "Rapid Inventory", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    RemoveGood(listgoods.SelectedItem)
-                    RemoveOpeningStock(listgoods.SelectedItem)
+                    ' The opening stock goes only with the Good itself.
+                    If RemoveGood(listgoods.SelectedItem) Then RemoveOpeningStock(listgoods.SelectedItem)
 
                     uti.GetGoods(listgoods)
 
@@ -149,6 +149,8 @@ Public Class Goods
                     txtvat.Text = Nothing
                     txtunit.Text = Nothing
                     listgoods.SelectedIndex = -1
+                    ' The fields are cleared, so Save inserts what is typed next.
+                    lblaction.Text = "New"
                 End If
             End If
         End If
@@ -158,8 +160,9 @@ Public Class Goods
     ''' Remove Good.
     ''' </summary>
     ''' <param name="name">Name of the Good</param>
+    ''' <returns>Whether the Good was removed.</returns>
     ''' <remarks>The Good is removed.</remarks>
-    Public Sub RemoveGood(ByVal name As String)
+    Public Function RemoveGood(ByVal name As String) As Boolean
         Dim uti As New Utilities
         con = New OleDbConnection(uti.DBStr)
         cmd = New OleDbCommand("Delete from [Goods] where GoodsName = @name", con)
@@ -169,18 +172,22 @@ Public Class Goods
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+            Return True
         Catch ex As Exception
             con.Close()
             Dim strr1 As String = "The record cannot be deleted or changed because table 'GoodsStock' includes related records."
             Dim strr2 As String = "The record cannot be deleted or changed because table 'PurchaseDetails' includes related records."
             Dim strr3 As String = "The record cannot be deleted or changed because table 'GoodsDescription' includes related records."
-            ' Only these three related-record messages are shown to the user. Any other failure of
-            ' the delete shows no message.
+            ' These three related-record messages are put to the user in plain words. Any other
+            ' failure of the delete shows its error.
             If ex.Message.ToString = strr1 Or ex.Message.ToString = strr2 Or ex.Message.ToString = strr3 Then
                 MsgBox("Sale or Purchase is done for " & name & vbNewLine & ". Cannot delete " & name, MsgBoxStyle.Critical)
+            Else
+                MsgBox(ex.ToString)
             End If
         End Try
-    End Sub
+        Return False
+    End Function
 
     ''' <summary>
     ''' Remove Opening Stock.
@@ -261,7 +268,7 @@ Public Class Goods
         ElseIf txtvat.Text = "" Then
             MsgBox("Please insert VAT", vbInformation)
             Return False
-        ElseIf uti.CharCount(txtvat.Text, ".") > 1 Then
+        ElseIf uti.CharCount(txtvat.Text, ".") > 1 Or Not IsNumeric(txtvat.Text) Then
             MsgBox("Invalid VAT value", vbInformation)
             Return False
         ElseIf txtunit.Text = "" Then

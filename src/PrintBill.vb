@@ -31,19 +31,22 @@ Public Class PrintBill
     ''' used.
     ''' </summary>
     Private Sub Add_Descriptors(ByVal OWarePath As String)
-        Dim bfile As System.IO.StreamReader = New System.IO.StreamReader(OWarePath)
-        Dim awfile As System.IO.StreamWriter = New System.IO.StreamWriter(WarePath)
+        ' Using closes both files even when the copy fails.
+        Using bfile As System.IO.StreamReader = New System.IO.StreamReader(OWarePath)
+            Using awfile As System.IO.StreamWriter = New System.IO.StreamWriter(WarePath)
 
-        Dim str As String = String.Empty
-        While bfile.Peek >= 0 ' Peek < 0 will mean end of the file
-            str = bfile.ReadLine + vbCrLf ' VbCrLf is important to end a line in the printed file content.
-            If str IsNot Nothing Then
-                awfile.Write(str)
-            End If
-        End While
-        awfile.Flush()
-        bfile.Close()
-        awfile.Close()
+                Dim str As String = String.Empty
+                While bfile.Peek >= 0 ' Peek < 0 will mean end of the file
+                    str = bfile.ReadLine + vbCrLf ' VbCrLf is important to end a line in the printed file content.
+                    If str IsNot Nothing Then
+                        awfile.Write(str)
+                    End If
+                End While
+                awfile.Flush()
+                bfile.Close()
+                awfile.Close()
+            End Using
+        End Using
     End Sub
     ''' <summary>
     ''' Lines are drawn downward from top; with top 100 and lineHeight 12, three lines land at 100,
@@ -54,11 +57,13 @@ Public Class PrintBill
 
         Dim fileStr As String = CStr(fontSize)
         Dim tFont As Font = New Font(fontFamily, CInt(fontSize))
+        ' The line height is fitted to the font before any line is drawn.
+        Call FontSize_CharHeight(fileStr, lineHeight)
         Using sr As IO.StreamReader = New IO.StreamReader(WarePath)
             Dim fileContent As String = sr.ReadToEnd
-            ' The string argument becomes its first character, so this splits on CR only. Each
-            ' part after the first keeps a leading LF, and a trailing CRLF gives one extra part.
-            Dim contentArr As String() = fileContent.Split(vbCrLf)
+            ' Splits at each CRLF, which ends every line that Add_Descriptors writes; the part
+            ' after the last CRLF is empty and draws nothing.
+            Dim contentArr As String() = fileContent.Split(New String() {vbCrLf}, StringSplitOptions.None)
             fileContent = String.Empty
             For Each content In contentArr
                 mainPage.DrawString(content, tFont, Brushes.Black, wareNameFirstPointX, top)
@@ -69,14 +74,14 @@ Public Class PrintBill
             sr.Close()
             sr.Dispose()
         End Using
-        Call FontSize_CharHeight(fileStr, lineHeight)
+        tFont.Dispose()
         Call FillCCData(vbLf + vbLf + CStr(mainPrint), lineHeight)
         pd.Print()
     End Sub
     ''' <summary>
     ''' Sizes outside 8 to 12 leave lineHeight as passed.
     ''' </summary>
-    Private Sub FontSize_CharHeight(ByVal cmbFontSize As String, ByVal lineHeight As Integer)
+    Private Sub FontSize_CharHeight(ByVal cmbFontSize As String, ByRef lineHeight As Integer)
         Select Case CInt(cmbFontSize)
             Case 8
                 lineHeight = 10

@@ -128,19 +128,21 @@ Public Class PurchaseBill
         If IsPageValid() Then
             ' lblaction is the mode flag: "New", "Edit", or empty while a bill is only being
             ' viewed. When it is empty, neither branch runs.
+            ' A bill that could not be written stays on the form.
             If lblaction.Text = "New" Then
-                SavePurchaseBill()
+                If Not SavePurchaseBill() Then Return
                 ClearComponents()
 
             ElseIf lblaction.Text = "Edit" Then
-                UpdatePurchaseBill()
+                If Not UpdatePurchaseBill() Then Return
                 ' Edit mode leaves the header panel disabled. It is enabled again here once the
-                ' update is written.
+                ' update is written, and the cleared form takes a new bill.
                 panelpurchase.Enabled = True
                 ClearComponents()
+                lblaction.Text = "New"
 
             End If
-            ' Stock is recomputed after every save that passes IsPageValid, whichever branch ran.
+            ' Stock is recomputed after every save that is written, whichever branch ran.
             uti.UpdateStock()
         End If
 
@@ -199,7 +201,7 @@ Public Class PurchaseBill
         Return isvalid
     End Function
 
-    Public Sub SavePurchaseBill()
+    Public Function SavePurchaseBill() As Boolean
         con = New OleDbConnection(uti.DBStr())
         Dim tr As OleDbTransaction
         Dim sql As String
@@ -266,15 +268,16 @@ Public Class PurchaseBill
                 cmd.ExecuteNonQuery()
             Next
             tr.Commit()
+            SavePurchaseBill = True
         Catch ex As Exception
             tr.Rollback()
             MsgBox(ex.ToString)
         End Try
         con.Close()
 
-    End Sub
+    End Function
 
-    Public Sub UpdatePurchaseBill()
+    Public Function UpdatePurchaseBill() As Boolean
         con = New OleDbConnection(uti.DBStr())
         Dim tr As OleDbTransaction
         Dim sql As String
@@ -313,10 +316,13 @@ Public Class PurchaseBill
             cmd.Parameters.Add("@dealername", OleDbType.VarChar).Value = txtname.Text
             cmd.ExecuteNonQuery()
 
-            ' SerialNo rows carry only the bill number, so they are matched on that alone.
-            sql = "Delete From [SerialNo] where PurchaseBillNo=@pno"
+            ' SerialNo rows carry only the bill number. This bill's lines are already deleted
+            ' above, so a serial number still on a line of that number belongs to another dealer's
+            ' bill and is kept.
+            sql = "Delete From [SerialNo] where PurchaseBillNo=@pno and SerialNo not in (select SerialNo from [PurchaseDetails] where BillNo=@billno)"
             cmd = New OleDbCommand(sql, con, tr)
             cmd.Parameters.Add("@pno", OleDbType.VarChar).Value = txtbillno.Text
+            cmd.Parameters.Add("@billno", OleDbType.VarChar).Value = txtbillno.Text
             cmd.ExecuteNonQuery()
 
             For i As Integer = dgbilldetails.Rows.Count - 1 To 0 Step -1
@@ -354,13 +360,14 @@ Public Class PurchaseBill
                 cmd.ExecuteNonQuery()
             Next
             tr.Commit()
+            UpdatePurchaseBill = True
         Catch ex As Exception
             tr.Rollback()
             MsgBox(ex.ToString)
         End Try
         con.Close()
 
-    End Sub
+    End Function
 
     Private Sub txtgoods_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtgoods.KeyDown
         If e.KeyCode = Keys.Down Then
@@ -470,8 +477,8 @@ Public Class PurchaseBill
         Dim dreader As OleDbDataReader
         Dim rateVAT As Boolean
         Dim cls As New Utilities
-
-        con = New OleDbConnection(cls.DBStr())
+        ' A connection of its own: GetGoodsDetails calls this while its reader on con is open.
+        Dim con As New OleDbConnection(cls.DBStr())
         cmd = New OleDbCommand("Select RateWithVAT from [Configure]", con)
         Try
             con.Open()

@@ -155,8 +155,8 @@ Public Class Receipt
         Return chk
     End Function
 
-    'Save Receipt
-    Sub SaveReceipt()
+    'Save Receipt, telling whether it was saved
+    Function SaveReceipt() As Boolean
         Dim qry As String = "Insert into [Receipt](ReceiptNo,ReceiptDate,Amount,Mode,Remark,Buyer,BillNo,InWords) values(@rno,@rdate,@amt,@mode,@remark,@buyer,@billno,@inwords)"
         con = New OleDbConnection(uti.DBStr)
         cmd = New OleDbCommand(qry, con)
@@ -181,12 +181,14 @@ Public Class Receipt
             cmd.ExecuteNonQuery()
             con.Close()
             txtbillno.Clear()
-            txtreceiptno.Clear()
+            ' The next receipt gets the next number.
+            txtreceiptno.Text = uti.GetNextReceiptNo().ToString
             txtpaidamt.Clear()
             cbmode.SelectedIndex = -1
             txtremark.Clear()
             GetReceipts(txtbuyer.Text)
             txtbillno.Focus()
+            Return True
         Catch ex As Exception
             con.Close()
             ' This matches the exact database text for a missing SaleBill row. Any other wording
@@ -197,9 +199,10 @@ Public Class Receipt
                 MsgBox(ex.ToString)
             End If
         End Try
-    End Sub
-    'Update Receipt
-    Sub UpdateReceipt()
+        Return False
+    End Function
+    'Update Receipt, telling whether it was updated
+    Function UpdateReceipt() As Boolean
         Dim qry As String = "Update [Receipt] SET ReceiptDate=@rdate,Amount=@amt,Mode=@mode,Remark=@remark,Buyer=@buyer,BillNo=@billno,InWords=@inwords where ReceiptNo=@rno"
         con = New OleDbConnection(uti.DBStr)
         cmd = New OleDbCommand(qry, con)
@@ -222,12 +225,15 @@ Public Class Receipt
             cmd.ExecuteNonQuery()
             con.Close()
             txtbillno.Clear()
-            txtreceiptno.Clear()
+            ' The cleared form is for a new receipt, with the next number.
+            lblaction.Text = "New"
+            txtreceiptno.Text = uti.GetNextReceiptNo().ToString
             txtpaidamt.Clear()
             cbmode.SelectedIndex = -1
             txtremark.Clear()
             GetReceipts(txtbuyer.Text)
             txtbillno.Focus()
+            Return True
         Catch ex As Exception
             con.Close()
             If ex.Message = "You cannot add or change a record because a related record is required in table 'SaleBill'." Then
@@ -236,7 +242,8 @@ Public Class Receipt
                 MsgBox(ex.ToString)
             End If
         End Try
-    End Sub
+        Return False
+    End Function
 
     Private Sub listreceiptno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listreceiptno.SelectedIndexChanged
         If listreceiptno.SelectedIndex = -1 Then
@@ -312,17 +319,15 @@ Public Class Receipt
     Private Sub btnsaveprnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsaveprnt.Click
         If IsPageValid() = True Then
             Dim rno As Long, rno2 As Long
-            ' The receipt number is read before saving because SaveReceipt clears txtreceiptno on
-            ' success.
+            ' The receipt number is read before saving because SaveReceipt puts the next number in
+            ' txtreceiptno on success. Only a receipt that was written is printed.
             If lblaction.Text = "New" Then
                 rno = CLng(txtreceiptno.Text)
-                SaveReceipt()
-                PrintReceipt(rno)
+                If SaveReceipt() Then PrintReceipt(rno)
                 GetAmounts(txtbuyer.Text)
             ElseIf lblaction.Text = "Edit" Then
                 rno2 = CLng(txtreceiptno.Text)
-                UpdateReceipt()
-                PrintReceipt(rno2)
+                If UpdateReceipt() Then PrintReceipt(rno2)
                 GetAmounts(txtbuyer.Text)
             End If
         End If

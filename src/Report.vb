@@ -176,9 +176,8 @@ Public Class Report
             For Each row In ds.Tables("SaleBill").Rows
                 ' row(8) indexes the columns of the typed SaleBill table in DataSet1, not the
                 ' select list, because Fill maps the result columns by name onto that existing
-                ' table. A null value becomes an empty string, which fails the conversion to
-                ' Double and lands in the Catch, so the sum of the earlier rows is returned.
-                sumSale += CStr(row(8).ToString)
+                ' table. A null value adds nothing, and the rows after it still count.
+                If Not IsDBNull(row(8)) Then sumSale += CStr(row(8).ToString)
             Next
             con.Close()
         Catch ex As Exception
@@ -204,7 +203,7 @@ Public Class Report
             saleledger.OpenSubreport("Receipt_Ledger.rpt").SetDataSource(ds)
             Dim row As DataRow
             For Each row In ds.Tables("Receipt").Rows
-                sumReceipt += CStr(row(2).ToString)
+                If Not IsDBNull(row(2)) Then sumReceipt += CStr(row(2).ToString)
             Next
             con.Close()
         Catch ex As Exception
@@ -262,7 +261,7 @@ Public Class Report
             salepurchase.OpenSubreport("SalePurchase_Sale.rpt").SetDataSource(ds)
             Dim row As DataRow
             For Each row In ds.Tables("SaleBill").Rows
-                sumSale += CStr(row(8).ToString)
+                If Not IsDBNull(row(8)) Then sumSale += CStr(row(8).ToString)
             Next
             con.Close()
         Catch ex As Exception
@@ -288,8 +287,8 @@ Public Class Report
             Dim row As DataRow
             For Each row In ds.Tables("PurchaseBill").Rows
                 ' row(4) is a position in the typed PurchaseBill table, not in the select list. A
-                ' null value fails the conversion the same way and returns the partial sum.
-                sumPurchase += CStr(row(4).ToString)
+                ' null value adds nothing, as above.
+                If Not IsDBNull(row(4)) Then sumPurchase += CStr(row(4).ToString)
             Next
             con.Close()
         Catch ex As Exception

@@ -21,7 +21,8 @@ Public Class SaleBill
     ''' </summary>
     Dim bill As New SaleBill_RPT
     ''' <summary>
-    ''' This holds the number of the last receipt inserted by SaveSaleBill.
+    ''' This holds the number of the receipt inserted by the last SaveSaleBill, or 0 when it
+    ''' inserted none.
     ''' </summary>
     Dim receiptno As Long
     Dim initiaQty As Double
@@ -447,12 +448,14 @@ Public Class SaleBill
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         If IsPageValid() Then
+            ' A bill that could not be written stays on the form. An edited bill, once written,
+            ' makes way for a new one.
             If lblaction.Text = "New" Then
-                SaveSaleBill()
+                If Not SaveSaleBill() Then Return
                 ClearComponents()
             ElseIf lblaction.Text = "Edit" Then
-                UpdateSaleBill()
-                ClearComponents()
+                If Not UpdateSaleBill() Then Return
+                btnnew_Click(sender, e)
             End If
             ' Stock is recounted after the write and goodstable is reloaded, so the next bill sees
             ' the new quantities.
@@ -494,13 +497,14 @@ Public Class SaleBill
         Return ret
     End Function
 
-    Public Sub SaveSaleBill()
+    Public Function SaveSaleBill() As Boolean
         con = New OleDbConnection(uti.DBStr)
         con.Open()
         Dim str As String
         ' The bill, receipt and lines share one transaction, so a failure in any insert rolls back
         ' all of them.
         Dim tx As OleDbTransaction = con.BeginTransaction()
+        receiptno = 0
         Try
             str = "Insert into [SaleBill](BillNo,BillDate,Buyer,PName,NetAmount,TotalTax,GrandTotal,InWords,PaidAmount) values(@billno,@billdate,@buyer,@pname,@netamt,@totalatax,@grandtotal,@inwords,@paidamt)"
             cmd = New OleDbCommand(str, con, tx)
@@ -554,14 +558,15 @@ nullreceipt:
                 cmd.ExecuteNonQuery()
             Next
             tx.Commit()
+            SaveSaleBill = True
         Catch ex As Exception
             tx.Rollback()
             MsgBox(ex.ToString)
         End Try
         con.Close()
-    End Sub
+    End Function
 
-    Public Sub UpdateSaleBill()
+    Public Function UpdateSaleBill() As Boolean
         con = New OleDbConnection(uti.DBStr)
         con.Open()
         Dim str As String
@@ -608,12 +613,13 @@ nullreceipt:
                 cmd.ExecuteNonQuery()
             Next
             tx.Commit()
+            UpdateSaleBill = True
         Catch ex As Exception
             tx.Rollback()
             MsgBox(ex.ToString)
         End Try
         con.Close()
-    End Sub
+    End Function
 
     Private Sub listbills_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listbills.SelectedIndexChanged
         If listbills.SelectedIndex = -1 Then Return
@@ -697,6 +703,7 @@ nullreceipt:
         dgbilldetails.Columns(2).ReadOnly = False
         GroupBox2.Enabled = True
         cbmode.Enabled = True
+        txtremark.Enabled = True
         dgbilldetails.Rows.Clear()
         txtbuy.Clear()
         txtbuy.Focus()
@@ -717,6 +724,8 @@ nullreceipt:
         cbmode.Enabled = False
         txtremark.Enabled = False
         GetGoods(txtgoods.Text)
+        ' goodstable is loaded afresh, so a second Edit does not add the bill's quantities twice.
+        GetGoodsInHashTable()
         UpdateHashTable()
     End Sub
 
@@ -785,22 +794,23 @@ nullreceipt:
 
     Private Sub btnsaveprnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsaveprnt.Click
         If IsPageValid() Then
+            ' A bill that could not be written stays on the form and is not printed.
             If lblaction.Text = "New" Then
-                SaveSaleBill()
+                If Not SaveSaleBill() Then Return
                 ' The bill is printed before ClearComponents, which replaces txtbillno with the
                 ' next bill number.
                 PrintBill(txtbillno.Text)
-                If MessageBox.Show("Do you want to print Receipt?", "Rapid Inventory", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                ' receiptno is 0 when SaveSaleBill inserted no receipt, as for a zero payment;
+                ' then there is no receipt to print.
+                If receiptno <> 0 AndAlso MessageBox.Show("Do you want to print Receipt?", "Rapid Inventory", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     Dim receiptform As New Receipt
-                    ' receiptno is set only when SaveSaleBill inserted a receipt. A zero payment
-                    ' leaves the number from an earlier save.
                     receiptform.PrintReceipt(receiptno)
                 End If
                 ClearComponents()
             ElseIf lblaction.Text = "Edit" Then
-                UpdateSaleBill()
+                If Not UpdateSaleBill() Then Return
                 PrintBill(txtbillno.Text)
-                ClearComponents()
+                btnnew_Click(sender, e)
             End If
             uti.UpdateStock()
             GetGoodsInHashTable()

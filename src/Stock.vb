@@ -38,7 +38,8 @@ Public Class Stock
             dr.Close()
             con.Close()
         Catch ex As Exception
-            dr.Close()
+            ' No reader exists yet when the open or the query itself fails.
+            If dr IsNot Nothing Then dr.Close()
             con.Close()
             MsgBox(ex.ToString)
         End Try
@@ -70,7 +71,7 @@ Public Class Stock
             dr.Close()
             con.Close()
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             con.Close()
             MsgBox(ex.ToString)
         End Try
@@ -100,8 +101,8 @@ Public Class Stock
             If IsPagevalid() Then
                 Dim vat As Double = uti.GetVAT(lblname.Text)
                 ' VAT is taken out of a VAT-inclusive total. For example, rate 100, qty 2 and VAT
-                ' 5 give 200 × 5 / 105 = 9.52. The text boxes are converted implicitly, so
-                ' non-numeric input throws here, before the Try.
+                ' 5 give 200 × 5 / 105 = 9.52. The text boxes are converted implicitly, before the
+                ' Try; IsPagevalid lets only numbers through.
                 Dim vatamt As Double = (txtrate.Text * txtqty.Text * vat) / (100 + vat)
                 Dim strin As String = "Insert into [PurchaseDetails](BillNo,BillDate,DealerName,GoodsName,Rate,Qty,Unit,VAT,VATAmt,Amount,SerialNo) values(@billno,@billdate,@dealer,@goods,@rate,@qty,@unit,@vat,@vatamt,@amt,@srno)"
                 con = New OleDbConnection(uti.DBStr()) : cmd = New OleDbCommand(strin, con)
@@ -128,20 +129,21 @@ Public Class Stock
                 ' can appear in the list.
                 uti.UpdateStock()
                 GetRates(listgoods.SelectedItem)
+                ' Only an entry that is taken closes the panel; a refused one stays open to be put right.
+                panelstock.Visible = False
             End If
-            panelstock.Visible = False
         End If
     End Sub
 
     Function IsPagevalid() As Boolean
         Dim bool As Boolean = True
         ' In Visual Basic, an empty string compares equal to Nothing, so a blank box fails this
-        ' check.
-        If txtrate.Text = Nothing Then
+        ' check, as does one that is not a number.
+        If txtrate.Text = Nothing Or Not IsNumeric(txtrate.Text) Then
             MsgBox("Please enter Rate", MsgBoxStyle.Information)
             bool = False
 
-        ElseIf txtqty.Text = Nothing Then
+        ElseIf txtqty.Text = Nothing Or Not IsNumeric(txtqty.Text) Then
             MsgBox("Please enter Quantity", MsgBoxStyle.Information)
             bool = False
         End If

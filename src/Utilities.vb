@@ -20,10 +20,12 @@ Public Class Utilities
             srno = cmd.ExecuteScalar()
             con.Close()
         Catch ex As InvalidCastException
+            con.Close()
             srno = "0"
         Catch ex As Exception
             con.Close()
             MsgBox(ex.ToString)
+            srno = "0"
         End Try
         Return srno + 1
     End Function
@@ -545,7 +547,7 @@ Public Class Utilities
             Counter = Counter + 2
         Loop
 
-        RupeesToWord = StrReturn & First3 & Cents & " Only"
+        RupeesToWord = "Rupees " & StrReturn & First3 & Cents & " Only"
 
 
     End Function

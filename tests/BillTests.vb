@@ -123,6 +123,49 @@ Public Class BillTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseBillNumberIsKeptApartByDealer()
+        Masters()
+        ' Dealer B's bill P1 has a Pen with serial number S1.
+        Sql("insert into [Dealer] values ('Dealer B', 'Lake Road', 'V3', '333')")
+        Sql("insert into [PurchaseBill](BillNo, BillDate, DealerName) values ('P1', ?, 'Dealer B')", Date.Today)
+        Sql("insert into [PurchaseDetails](BillNo, BillDate, DealerName, GoodsName, Rate, Qty, SerialNo) values ('P1', ?, 'Dealer B', 'Pen', 100, 1, 'S1')", Date.Today)
+        Sql("insert into [SerialNo] values ('S1', 'Pen', 'P1', 100)")
+        Dim f As PurchaseBill = Open(Of PurchaseBill)()
+        For i As Integer = 1 To 2
+            PickDealer(f)
+            f.txtbillno.Text = "P1"
+            f.txtsrno.Text = "S2"
+            AddPurchaseLine(f, "Pen", "1", "112", 0)
+            f.txtamtpaid.Text = "0"
+            f.cbmode.SelectedItem = "Cash"
+            f.btnsave.PerformClick()
+        Next
+        ' Dealer A's P1 is saved once; the second save fails and the bill stays on the form.
+        Assert.Single(Messages)
+        Assert.Equal(2L, Sql("select count(*) from [PurchaseBill]"))
+        Assert.Equal(1, f.dgbilldetails.Rows.Count)
+        Assert.Equal("P1", f.txtbillno.Text)
+
+        ' Editing Dealer A's P1 leaves Dealer B's serial numbers alone.
+        PickDealer(f)
+        f.listbills.SelectedIndex = 0
+        f.btnedit.PerformClick()
+        f.btnsave.PerformClick()
+        Assert.Single(Messages)
+        Assert.Equal("S1,S2", Sql("select group_concat(SerialNo) from (select SerialNo from [SerialNo] order by SerialNo)"))
+
+        ' The cleared form takes a new bill, not another edit.
+        PickDealer(f)
+        f.txtbillno.Text = "P2"
+        AddPurchaseLine(f, "Ink", "1", "105", 0)
+        f.txtamtpaid.Text = "0"
+        f.cbmode.SelectedItem = "Cash"
+        f.btnsave.PerformClick()
+        Assert.Single(Messages)
+        Assert.Equal(1L, Sql("select count(*) from [PurchaseDetails] where BillNo = 'P2'"))
+    End Sub
+
+    <Fact>
     Public Sub SaleBillFromStockIsSavedWithReceiptViewedEditedAndRemoved()
         Masters()
         OpeningStock()
@@ -176,6 +219,39 @@ Public Class BillTests
         Assert.Equal(0L, Sql("select count(*) from [GoodsDescription]"))
         Assert.Equal(0L, Sql("select count(*) from [Receipt]"))
         Assert.Equal(5, Num("select Qty from [GoodsStock] where GoodsName = 'Pen'"))
+    End Sub
+
+    <Fact>
+    Public Sub SaleBillWithAUsedNumberStaysAndAfterAnEditANewBillIsSaved()
+        Masters()
+        OpeningStock()
+        Dim f As SaleBill = Open(Of SaleBill)()
+        For Each billno As String In {"1", "1"}
+            PickBuyer(f)
+            AddSaleLine(f, "Pen|100|-", "1", "0")
+            f.txtbillno.Text = billno
+            f.txtamtpaid.Text = "0"
+            f.cbmode.SelectedItem = "Cash"
+            f.btnsave.PerformClick()
+        Next
+        ' The second bill 1 is refused and stays on the form.
+        Assert.Single(Messages)
+        Assert.Equal(1L, Sql("select count(*) from [SaleBill]"))
+        Assert.Equal(1, f.dgbilldetails.Rows.Count)
+
+        PickBuyer(f)
+        f.listbills.SelectedIndex = 0
+        f.btnedit.PerformClick()
+        f.btnsave.PerformClick()
+        ' The cleared form takes a new bill, not another edit.
+        PickBuyer(f)
+        AddSaleLine(f, "Ink|50|-", "2", "0")
+        f.txtamtpaid.Text = "10"
+        f.cbmode.SelectedItem = "Cash"
+        f.btnsave.PerformClick()
+        Assert.Single(Messages)
+        Assert.Equal(2L, Sql("select count(*) from [SaleBill]"))
+        Assert.Equal(10, Num("select Amount from [Receipt] where BillNo = 2"))
     End Sub
 
     <Fact>
@@ -244,6 +320,25 @@ Public Class BillTests
         Assert.Equal("Do you really want to remove this Receipt?", LastMessage)
         Assert.Equal(1L, Sql("select count(*) from [Receipt]"))
         Assert.Equal("1", f.txtreceiptno.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptsEnteredOneAfterAnother()
+        Masters()
+        Sql("insert into [SaleBill](BillNo, BillDate, Buyer, GrandTotal, PaidAmount) values (1, ?, 'Ram', 500, 0)", Date.Today)
+        Dim f As Receipt = Open(Of Receipt)()
+        f.txtbuyer.Text = "Ram"
+        f.listbuyers.SelectedIndex = 0
+        Press(f.listbuyers, Keys.Enter)
+        For Each paid As String In {"100", "50"}
+            f.txtbillno.Text = "1"
+            f.txtpaidamt.Text = paid
+            f.cbmode.SelectedItem = "Cash"
+            f.btnsave.PerformClick()
+        Next
+        Assert.Empty(Messages)
+        Assert.Equal({"2", "1"}, f.listreceiptno.Items.Cast(Of String)())
+        Assert.Equal("350", f.txttotaldue.Text)
     End Sub
 
     <Fact>

@@ -43,6 +43,20 @@ Public Class MasterTests
         f.btnsave.PerformClick()
         Assert.Equal(1L, Sql("select count(*) from Firm"))
         Assert.Equal("010203", Sql("select hex(Logo) from Firm where FirmName = 'Acme Traders'"))
+
+        ' Edited without browsing again, the firm keeps its logo.
+        f = Open(Of Firm)()
+        f.txtaddress.Text = "Mumbai"
+        f.btnsave.PerformClick()
+        Assert.Equal("010203", Sql("select hex(Logo) from Firm where Address = 'Mumbai'"))
+
+        ' A logo file gone by the time of saving is reported, and the firm stays as it was.
+        f = Open(Of Firm)()
+        f.txtname.Text = "Acme Stores"
+        f.txtlogo.Text = Path.GetFullPath("gone.bin")
+        f.btnsave.PerformClick()
+        Assert.Contains("gone.bin", LastMessage)
+        Assert.Equal("Acme Traders", Sql("select FirmName from Firm where hex(Logo) = '010203'"))
     End Sub
 
     <Fact>
@@ -88,9 +102,16 @@ Public Class MasterTests
 
         Sql("insert into PurchaseBill(BillNo, BillDate, DealerName) values('P1', ?, 'Raman')", Date.Today)
         f.listdealer.SelectedItem = "Raman"
+        f.btnedit.PerformClick()
         f.btnremove.PerformClick()
         Assert.Equal(New Object() {"Shyam"}, f.listdealer.Items.Cast(Of Object).ToArray())
         Assert.Equal(0L, Sql("select count(*) from PurchaseBill"))
+
+        ' The form is ready for a new dealer once the edited one is removed.
+        f.txtname.Text = "Gopal"
+        f.txtaddress.Text = "Nashik"
+        f.btnsave.PerformClick()
+        Assert.Equal(New Object() {"Gopal", "Shyam"}, f.listdealer.Items.Cast(Of Object).ToArray())
     End Sub
 
     <Fact>
@@ -115,9 +136,16 @@ Public Class MasterTests
         Sql("insert into SaleBill(BillNo, BillDate, Buyer) values(1, ?, 'Ravi K')", Date.Today)
         Sql("insert into Receipt(ReceiptNo, Buyer, BillNo) values(1, 'Ravi K', 1)")
         f.listbuyer.SelectedItem = "Ravi K"
+        f.btnedit.PerformClick()
         f.btnremove.PerformClick()
         Assert.Empty(f.listbuyer.Items)
         Assert.Equal(0L, Sql("select (select count(*) from Buyer) + (select count(*) from SaleBill) + (select count(*) from Receipt)"))
+
+        ' The form is ready for a new buyer once the edited one is removed.
+        f.txtname.Text = "Mohan"
+        f.txtaddress.Text = "Goa"
+        f.btnsave.PerformClick()
+        Assert.Equal(New Object() {"Mohan"}, f.listbuyer.Items.Cast(Of Object).ToArray())
     End Sub
 
     <Fact>
@@ -135,14 +163,25 @@ Public Class MasterTests
         f.listgoods.SelectedItem = "Rice"
         f.btnedit.PerformClick()
         f.txtname.Text = "Basmati"
+        f.txtvat.Text = "."
+        f.btnsave.PerformClick()
+        Assert.Equal("Invalid VAT value", LastMessage)
         f.txtvat.Text = "12.5"
         f.btnsave.PerformClick()
         Assert.Equal(12.5, Sql("select VAT from Goods where GoodsName = 'Basmati' and Unit = 'Kg'"))
 
         f.listgoods.SelectedItem = "Basmati"
+        f.btnedit.PerformClick()
         f.btnremove.PerformClick()
         Assert.Empty(f.listgoods.Items)
         Assert.Equal(0L, Sql("select count(*) from Goods"))
+
+        ' The form is ready for a new good once the edited one is removed.
+        f.txtname.Text = "Wheat"
+        f.txtvat.Text = "5"
+        f.txtunit.Text = "Kg"
+        f.btnsave.PerformClick()
+        Assert.Equal(New Object() {"Wheat"}, f.listgoods.Items.Cast(Of Object).ToArray())
     End Sub
 
     <Fact>
@@ -150,6 +189,10 @@ Public Class MasterTests
         Purchase("P1", Date.Today, "Rice", 10, 2, "-")
         Purchase("P1", Date.Today, "Dal", 20, 2, "-")
         Sale(1, Date.Today, "Dal", 20, 2, "-")
+        ' Tea: opening stock of 1, sold, so none is left.
+        Sql("insert into Goods values('Tea', 5, 'Kg')")
+        Sql("insert into PurchaseDetails(GoodsName, Rate, Qty, SerialNo) values('Tea', 30, 1, '-')")
+        Sale(1, Date.Today, "Tea", 30, 1, "-")
         Call New Utilities().UpdateStock()
         Dim f As Goods = Open(Of Goods)()
         f.listgoods.SelectedItem = "Rice"
@@ -158,7 +201,12 @@ Public Class MasterTests
         f.listgoods.SelectedItem = "Dal"
         f.btnremove.PerformClick()
         Assert.Equal("Sale or Purchase is done for Dal" & vbNewLine & ". Cannot delete Dal", LastMessage)
-        Assert.Equal(2L, Sql("select count(*) from Goods"))
+        ' A good that is kept keeps its opening stock.
+        f.listgoods.SelectedItem = "Tea"
+        f.btnremove.PerformClick()
+        Assert.Equal("Sale or Purchase is done for Tea" & vbNewLine & ". Cannot delete Tea", LastMessage)
+        Assert.Equal(1L, Sql("select count(*) from PurchaseDetails where GoodsName = 'Tea' and BillNo is null"))
+        Assert.Equal(3L, Sql("select count(*) from Goods"))
     End Sub
 
     <Fact>
@@ -211,6 +259,10 @@ Public Class StockTests
         f.txtqty.Text = "2"
         Press(f.txtqty, Keys.Enter)
         Assert.Equal("Please enter Rate", LastMessage)
+        f.txtrate.Text = "100"
+        f.txtqty.Text = "two"
+        Press(f.txtqty, Keys.Enter)
+        Assert.Equal("Please enter Quantity", LastMessage)
 
         f.btnaddstock.PerformClick()
         f.txtrate.Text = "100"
@@ -287,6 +339,10 @@ Public Class ExpenseGainTests
         f.btnexpadd.PerformClick()
         f.txtexpdesc.Text = "Rent"
         f.txtexpremark.Text = "Shop"
+        ' An amount that is not a number is not taken.
+        f.txtexpamt.Text = "15OO"
+        Press(f.txtexpamt, Keys.Enter)
+        Assert.Empty(f.listexpense.Items)
         f.txtexpamt.Text = "1500"
         Press(f.txtexpamt, Keys.Enter)
         Assert.Equal(New Object() {"Rent|1500->1|Shop"}, f.listexpense.Items.Cast(Of Object).ToArray())
