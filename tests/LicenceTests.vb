@@ -10,8 +10,12 @@ Public Class LicenceTests
     Private Const Refusal As String = "This licence server refuses every request: no licence can be issued here."
     Private Const NoFirm As String = "Please insert following details in Firm" & vbNewLine & "-Firm Name" & vbNewLine & "-Email Address"
 
-    ' The server runs in its own process, as the README's start command runs it.
+    ' The server runs in its own process, as the README's start command runs it. The tests call it
+    ' from the test's thread, which waits for the answer; a window made there would put its own
+    ' synchronization context on that thread, and Mono's web client at times hands its work to
+    ' that context, which the waiting thread never runs, so the call times out.
     Shared Sub New()
+        WindowsFormsSynchronizationContext.AutoInstall = False
         Dim server As Process = Process.Start(New ProcessStartInfo("mono", """" & GetType(LicenceServer).Assembly.Location & """") With {.UseShellExecute = False})
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() server.Kill()
         For i As Integer = 1 To 100
