@@ -129,7 +129,8 @@ Public Class Stock
                 ' can appear in the list.
                 uti.UpdateStock()
                 GetRates(listgoods.SelectedItem)
-                ' Only an entry that is taken closes the panel; a refused one stays open to be put right.
+                ' Only an entry that is taken closes the panel; a refused one stays open to be put
+                ' right.
                 panelstock.Visible = False
             End If
         End If
