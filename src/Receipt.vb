@@ -318,7 +318,7 @@ Public Class Receipt
 
     Private Sub btnsaveprnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsaveprnt.Click
         If IsPageValid() = True Then
-            Dim rno As Long, rno2 As Long
+            Dim rno As Long
             ' The receipt number is read before saving because SaveReceipt puts the next number in
             ' txtreceiptno on success. Only a receipt that was written is printed.
             If lblaction.Text = "New" Then
@@ -326,8 +326,8 @@ Public Class Receipt
                 If SaveReceipt() Then PrintReceipt(rno)
                 GetAmounts(txtbuyer.Text)
             ElseIf lblaction.Text = "Edit" Then
-                rno2 = CLng(txtreceiptno.Text)
-                If UpdateReceipt() Then PrintReceipt(rno2)
+                rno = CLng(txtreceiptno.Text)
+                If UpdateReceipt() Then PrintReceipt(rno)
                 GetAmounts(txtbuyer.Text)
             End If
         End If
@@ -430,7 +430,7 @@ Public Class Receipt
             ds.EnforceConstraints = False
             da.Fill(ds, "Receipt")
             receiptReport.SetDataSource(ds)
-            receiptReport.SetDatabaseLogon(db.GetId, CStr(db.GetPwd))
+            receiptReport.SetDatabaseLogon(db.GetId, db.GetPwd)
             receiptReport.VerifyDatabase()
             receiptReport.Refresh()
             ' Prints one uncollated copy. Page range 0 to 0 prints all pages.

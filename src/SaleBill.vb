@@ -25,7 +25,7 @@ Public Class SaleBill
     ''' inserted none.
     ''' </summary>
     Dim receiptno As Long
-    Dim initiaQty As Double
+    Dim initialQty As Double
 
 
     Private Sub SaleBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -95,7 +95,6 @@ Public Class SaleBill
 
     Public Sub GetSaleBills(ByVal name As String)
         listbills.Items.Clear()
-        Dim displayall As Boolean = False
         con = New OleDbConnection(uti.DBStr)
         cmd = New OleDbCommand("Select BillNo from [SaleBill] where Buyer = @name order by BillNo desc", con)
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = name
@@ -299,8 +298,7 @@ Public Class SaleBill
             MsgBox("Quantity not in Stock", MsgBoxStyle.Information)
             Return
         End If
-        Dim gdetail As String = txtgoods.Text
-        GetGoodsDetails(gdetail)
+        GetGoodsDetails(txtgoods.Text)
         ' This uses lblrate, not txtrate, so the entry matches the listgoods text and
         ' RemoveGoodsEntries hides that stock line from further picks.
         listremovegoods.Items.Add(txtgoods.Text & "|" & lblrate.Text & "|" & txtsrno.Text)
@@ -371,9 +369,9 @@ Public Class SaleBill
     End Sub
 
     Private Sub dgbilldetails_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgbilldetails.CellBeginEdit
-        ' Column 2 is read whichever cell is being edited, so initiaQty always holds the row's
+        ' Column 2 is read whichever cell is being edited, so initialQty always holds the row's
         ' quantity before the edit.
-        initiaQty = CDbl(dgbilldetails(2, e.RowIndex).Value.ToString)
+        initialQty = CDbl(dgbilldetails(2, e.RowIndex).Value.ToString)
     End Sub
 
     Private Sub dgbilldetails_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgbilldetails.CellEndEdit
@@ -383,7 +381,7 @@ Public Class SaleBill
         If CDbl(dgbilldetails(2, e.RowIndex).Value.ToString) > qty Then
             ' This rolls back to the quantity saved in CellBeginEdit. The totals below are still
             ' recomputed from that value.
-            dgbilldetails(2, e.RowIndex).Value = initiaQty.ToString
+            dgbilldetails(2, e.RowIndex).Value = initialQty.ToString
             MsgBox("Quantity not in Stock" & vbNewLine & "Max. Quantity: " & qty.ToString, MsgBoxStyle.Critical)
         End If
 
@@ -751,8 +749,7 @@ nullreceipt:
 
     Public Sub RemoveBill(ByVal billno As Long)
         con = New OleDbConnection(uti.DBStr)
-        Dim str As String = "Delete from [SaleBill] where BillNo=@billno"
-        cmd = New OleDbCommand(str, con)
+        cmd = New OleDbCommand("Delete from [SaleBill] where BillNo=@billno", con)
         cmd.Parameters.Add("@billno", OleDbType.BigInt).Value = billno
         Try
             con.Open()
@@ -765,8 +762,7 @@ nullreceipt:
     End Sub
 
     Private Sub listgoods_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listgoods.SelectedIndexChanged
-        Dim str As String = listgoods.SelectedItem.ToString
-        lblqty.Text = (goodstable(str)).ToString
+        lblqty.Text = goodstable(listgoods.SelectedItem.ToString).ToString
     End Sub
 
     Public Function GetMaxQty(ByVal name As String, ByVal goodsrate As Double) As Double
