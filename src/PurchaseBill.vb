@@ -79,7 +79,6 @@ Public Class PurchaseBill
         listbills.Items.Clear()
 
 
-        Dim exist As Boolean = False
         con = New OleDbConnection(uti.DBStr())
         cmd = New OleDbCommand("Select BillNo from [PurchaseBill] where DealerName = @name", con)
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = name
@@ -501,7 +500,7 @@ Public Class PurchaseBill
         con = New OleDbConnection(uti.DBStr())
         cmd = New OleDbCommand(sql, con)
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = goods
-        Dim vat, vatAmt, taxableRate As Double
+        Dim vat, vatShare As Double
         Try
             con.Open()
             dr = cmd.ExecuteReader
@@ -531,22 +530,22 @@ Public Class PurchaseBill
                     ' Here the rate already includes VAT, so the VAT share of the line is total *
                     ' vat / (100 + vat). E.g. rate 112, qty 2, VAT 12 gives 224 * 12 / 112 = 24
                     ' VAT and an amount of 200.
-                    taxableRate = CDbl(txtrate.Text) * CDbl(txtqty.Text) * vat / (100 + vat)
+                    vatShare = CDbl(txtrate.Text) * CDbl(txtqty.Text) * vat / (100 + vat)
 
-                    dgbilldetails.Item(5, 0).Value = Math.Round(taxableRate, 2, MidpointRounding.AwayFromZero)
+                    dgbilldetails.Item(5, 0).Value = Math.Round(vatShare, 2, MidpointRounding.AwayFromZero)
 
-                    dgbilldetails.Item(6, 0).Value = Math.Round(CDbl(txtrate.Text) * CDbl(txtqty.Text) - taxableRate, 2, MidpointRounding.AwayFromZero)
+                    dgbilldetails.Item(6, 0).Value = Math.Round(CDbl(txtrate.Text) * CDbl(txtqty.Text) - vatShare, 2, MidpointRounding.AwayFromZero)
                 Else
                     ' Here the rate excludes VAT, so this is the VAT per unit, and the grid shows
                     ' rate plus VAT as the Rate. E.g. rate 100, VAT 12, qty 2 gives a shown rate
                     ' of 112, VAT amount 24 and amount 200.
-                    taxableRate = CDbl(txtrate.Text) * vat / 100
+                    vatShare = CDbl(txtrate.Text) * vat / 100
 
-                    dgbilldetails.Item(1, 0).Value = CDbl(txtrate.Text) + taxableRate
+                    dgbilldetails.Item(1, 0).Value = CDbl(txtrate.Text) + vatShare
 
-                    dgbilldetails.Item(5, 0).Value = Math.Round(taxableRate * CDbl(txtqty.Text), 2, MidpointRounding.AwayFromZero)
+                    dgbilldetails.Item(5, 0).Value = Math.Round(vatShare * CDbl(txtqty.Text), 2, MidpointRounding.AwayFromZero)
 
-                    dgbilldetails.Item(6, 0).Value = Math.Round((CDbl(txtrate.Text) + taxableRate) * CDbl(txtqty.Text) - taxableRate * CDbl(txtqty.Text), 2, MidpointRounding.AwayFromZero)
+                    dgbilldetails.Item(6, 0).Value = Math.Round((CDbl(txtrate.Text) + vatShare) * CDbl(txtqty.Text) - vatShare * CDbl(txtqty.Text), 2, MidpointRounding.AwayFromZero)
                 End If
             End While
             con.Close()
@@ -554,12 +553,12 @@ Public Class PurchaseBill
 
             If RateWithVAT() Then
                 ' Both branches add the unrounded line amount, which is the shown rate times
-                ' quantity less the line's VAT. In this branch taxableRate already holds the VAT
+                ' quantity less the line's VAT. In this branch vatShare already holds the VAT
                 ' for the whole line. In the other branch it holds VAT per unit, hence the extra
                 ' multiply by quantity.
-                txtnetamt.Text = Math.Round(CDbl(txtnetamt.Text) + CDbl(dgbilldetails.Item(1, 0).Value) * CDbl(dgbilldetails.Item(2, 0).Value) - taxableRate, 2, MidpointRounding.AwayFromZero)
+                txtnetamt.Text = Math.Round(CDbl(txtnetamt.Text) + CDbl(dgbilldetails.Item(1, 0).Value) * CDbl(dgbilldetails.Item(2, 0).Value) - vatShare, 2, MidpointRounding.AwayFromZero)
             Else
-                txtnetamt.Text = Math.Round(CDbl(txtnetamt.Text) + CDbl(dgbilldetails.Item(1, 0).Value) * CDbl(dgbilldetails.Item(2, 0).Value) - taxableRate * CDbl(txtqty.Text), 2, MidpointRounding.AwayFromZero)
+                txtnetamt.Text = Math.Round(CDbl(txtnetamt.Text) + CDbl(dgbilldetails.Item(1, 0).Value) * CDbl(dgbilldetails.Item(2, 0).Value) - vatShare * CDbl(txtqty.Text), 2, MidpointRounding.AwayFromZero)
             End If
 
             ' The grand total is rebuilt from the rounded net and tax, not summed line by line.

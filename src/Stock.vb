@@ -59,7 +59,7 @@ Public Class Stock
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = goodsname
         ' OleDb binds parameters by position, not by name, so these must be added in placeholder
         ' order: name first, then rate.
-        cmd.Parameters.Add("@name", OleDbType.Double).Value = rate
+        cmd.Parameters.Add("@rate", OleDbType.Double).Value = rate
         Try
             con.Open()
             dr = cmd.ExecuteReader
@@ -104,8 +104,7 @@ Public Class Stock
                 ' 5 give 200 × 5 / 105 = 9.52. The text boxes are converted implicitly, before the
                 ' Try; IsPagevalid lets only numbers through.
                 Dim vatamt As Double = (txtrate.Text * txtqty.Text * vat) / (100 + vat)
-                Dim strin As String = "Insert into [PurchaseDetails](BillNo,BillDate,DealerName,GoodsName,Rate,Qty,Unit,VAT,VATAmt,Amount,SerialNo) values(@billno,@billdate,@dealer,@goods,@rate,@qty,@unit,@vat,@vatamt,@amt,@srno)"
-                con = New OleDbConnection(uti.DBStr()) : cmd = New OleDbCommand(strin, con)
+                con = New OleDbConnection(uti.DBStr()) : cmd = New OleDbCommand("Insert into [PurchaseDetails](BillNo,BillDate,DealerName,GoodsName,Rate,Qty,Unit,VAT,VATAmt,Amount,SerialNo) values(@billno,@billdate,@dealer,@goods,@rate,@qty,@unit,@vat,@vatamt,@amt,@srno)", con)
                 ' Opening stock has no bill, date or dealer, so these columns are stored as null.
                 cmd.Parameters.Add("@billno", OleDbType.Integer).Value = DBNull.Value
                 cmd.Parameters.Add("@billdate", OleDbType.Date).Value = DBNull.Value
@@ -137,18 +136,18 @@ Public Class Stock
     End Sub
 
     Function IsPagevalid() As Boolean
-        Dim bool As Boolean = True
+        Dim isValid As Boolean = True
         ' In Visual Basic, an empty string compares equal to Nothing, so a blank box fails this
         ' check, as does one that is not a number.
         If txtrate.Text = Nothing Or Not IsNumeric(txtrate.Text) Then
             MsgBox("Please enter Rate", MsgBoxStyle.Information)
-            bool = False
+            isValid = False
 
         ElseIf txtqty.Text = Nothing Or Not IsNumeric(txtqty.Text) Then
             MsgBox("Please enter Quantity", MsgBoxStyle.Information)
-            bool = False
+            isValid = False
         End If
-        Return bool
+        Return isValid
     End Function
 
 End Class
