@@ -171,7 +171,7 @@ Public Class ExpenseGain
         ' match their order in the SQL.
         cmd = New OleDbCommand("Update [" + group + "] SET GroupName=@name where GroupName=@temp", con)
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = name
-        cmd.Parameters.Add("@temp", OleDbType.VarChar).Value = temp(group)
+        cmd.Parameters.Add("@temp", OleDbType.VarChar).Value = namesBeforeEdit(group)
         Try
             con.Open()
             cmd.ExecuteNonQuery()
@@ -195,13 +195,13 @@ Public Class ExpenseGain
     ''' Holds, for each group table, the name as it was before editing, so an expense group edit
     ''' and a gain group edit keep their own. The edit buttons set it and UpdateGroup reads it.
     ''' </summary>
-    Shared temp As New Hashtable
+    Shared namesBeforeEdit As New Hashtable
 
     Private Sub btneditexpgroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btneditexpgroup.Click
         If listexpgroup.SelectedIndex <> -1 Then
             lblexpaction.Text = "Edit"
             txtexpgroup.Text = listexpgroup.SelectedItem
-            temp("ExpGroup") = txtexpgroup.Text
+            namesBeforeEdit("ExpGroup") = txtexpgroup.Text
         End If
     End Sub
 
@@ -281,7 +281,7 @@ Public Class ExpenseGain
         If listgngroup.SelectedIndex <> -1 Then
             lblgainaction.Text = "Edit"
             txtgaingroup.Text = listgngroup.SelectedItem
-            temp("GainGroup") = txtgaingroup.Text
+            namesBeforeEdit("GainGroup") = txtgaingroup.Text
         End If
     End Sub
 

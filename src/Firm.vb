@@ -144,6 +144,6 @@ Public Class Firm
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         ' FileOk fires only on OK, so cancelling keeps the previous path.
-        txtlogo.Text = OpenFileDialog1.FileName.ToString
+        txtlogo.Text = OpenFileDialog1.FileName
     End Sub
 End Class

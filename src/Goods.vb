@@ -50,7 +50,7 @@ Public Class Goods
     ''' the Gods Details are displayed.</remarks>
     Public Sub GetGoodsDetails(ByVal name As String)
         Dim uti As New Utilities
-        Dim d1 As OleDbDataReader
+        Dim reader As OleDbDataReader
         con = New OleDbConnection(uti.DBStr)
 
         cmd = New OleDbCommand("Select GoodsName, VAT, Unit from [Goods] where GoodsName=@name", con)
@@ -59,13 +59,13 @@ Public Class Goods
 
         Try
             con.Open()
-            d1 = cmd.ExecuteReader()
+            reader = cmd.ExecuteReader()
             ' If more than one row has the name, the last one read fills the boxes. If none is
             ' found, the boxes keep their previous text.
-            While d1.Read
-                txtname.Text = d1(0).ToString
-                txtvat.Text = d1(1).ToString
-                txtunit.Text = d1(2).ToString
+            While reader.Read
+                txtname.Text = reader(0).ToString
+                txtvat.Text = reader(1).ToString
+                txtunit.Text = reader(2).ToString
             End While
             con.Close()
         Catch ex As Exception
@@ -175,12 +175,12 @@ Public Class Goods
             Return True
         Catch ex As Exception
             con.Close()
-            Dim strr1 As String = "The record cannot be deleted or changed because table 'GoodsStock' includes related records."
-            Dim strr2 As String = "The record cannot be deleted or changed because table 'PurchaseDetails' includes related records."
-            Dim strr3 As String = "The record cannot be deleted or changed because table 'GoodsDescription' includes related records."
+            Dim goodsStockError As String = "The record cannot be deleted or changed because table 'GoodsStock' includes related records."
+            Dim purchaseDetailsError As String = "The record cannot be deleted or changed because table 'PurchaseDetails' includes related records."
+            Dim goodsDescriptionError As String = "The record cannot be deleted or changed because table 'GoodsDescription' includes related records."
             ' These three related-record messages are put to the user in plain words. Any other
             ' failure of the delete shows its error.
-            If ex.Message.ToString = strr1 Or ex.Message.ToString = strr2 Or ex.Message.ToString = strr3 Then
+            If ex.Message = goodsStockError Or ex.Message = purchaseDetailsError Or ex.Message = goodsDescriptionError Then
                 MsgBox("Sale or Purchase is done for " & name & vbNewLine & ". Cannot delete " & name, MsgBoxStyle.Critical)
             Else
                 MsgBox(ex.ToString)
@@ -286,9 +286,9 @@ Public Class Goods
     ''' <remarks>The Good is saved in Database.</remarks>
     Public Sub SaveGood()
         Dim uti As New Utilities
-        Dim stra As String = "Insert into [Goods](GoodsName,VAT,Unit) values(@name,@vat,@unit)"
+        Dim sql As String = "Insert into [Goods](GoodsName,VAT,Unit) values(@name,@vat,@unit)"
         con = New OleDbConnection(uti.DBStr)
-        cmd = New OleDbCommand(stra, con)
+        cmd = New OleDbCommand(sql, con)
 
         cmd.Parameters.Add("@name", OleDbType.VarChar).Value = txtname.Text
         ' Rounds to two places with halves going up in size, not to the even digit. For example,
@@ -318,9 +318,9 @@ Public Class Goods
     ''' GoodsPanel is disabled.</remarks>
     Public Sub UpdateGood()
         Dim uti As New Utilities
-        Dim stra As String = "Update [Goods] SET GoodsName=@name, VAT=@vat, Unit=@unit where GoodsName=@dname"
+        Dim sql As String = "Update [Goods] SET GoodsName=@name, VAT=@vat, Unit=@unit where GoodsName=@dname"
         con = New OleDbConnection(uti.DBStr)
-        cmd = New OleDbCommand(stra, con)
+        cmd = New OleDbCommand(sql, con)
 
         ' OleDb matches parameters by position, not by name, so the Add calls must follow the
         ' placeholder order in the SQL text.
