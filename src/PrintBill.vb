@@ -32,19 +32,19 @@ Public Class PrintBill
     ''' </summary>
     Private Sub Add_Descriptors(ByVal OWarePath As String)
         ' Using closes both files even when the copy fails.
-        Using bfile As System.IO.StreamReader = New System.IO.StreamReader(OWarePath)
-            Using awfile As System.IO.StreamWriter = New System.IO.StreamWriter(WarePath)
+        Using sourceFile As System.IO.StreamReader = New System.IO.StreamReader(OWarePath)
+            Using wareFile As System.IO.StreamWriter = New System.IO.StreamWriter(WarePath)
 
                 Dim str As String = String.Empty
-                While bfile.Peek >= 0 ' Peek < 0 will mean end of the file
-                    str = bfile.ReadLine + vbCrLf ' VbCrLf is important to end a line in the printed file content.
+                While sourceFile.Peek >= 0 ' Peek < 0 will mean end of the file
+                    str = sourceFile.ReadLine + vbCrLf ' VbCrLf is important to end a line in the printed file content.
                     If str IsNot Nothing Then
-                        awfile.Write(str)
+                        wareFile.Write(str)
                     End If
                 End While
-                awfile.Flush()
-                bfile.Close()
-                awfile.Close()
+                wareFile.Flush()
+                sourceFile.Close()
+                wareFile.Close()
             End Using
         End Using
     End Sub
@@ -55,10 +55,10 @@ Public Class PrintBill
     Public Sub Print_Document(ByVal fontFamily As String, ByVal fontSize As Integer, ByVal pd As PrintDocument, ByVal mainPage As Graphics, _
                                ByVal mainPrint As Integer, ByVal lineHeight As Integer, ByVal top As Integer, ByVal wareNameFirstPointX As Integer, ByVal wareNameLastPointX As Integer)
 
-        Dim fileStr As String = CStr(fontSize)
-        Dim tFont As Font = New Font(fontFamily, CInt(fontSize))
+        Dim fontSizeText As String = CStr(fontSize)
+        Dim tFont As Font = New Font(fontFamily, fontSize)
         ' The line height is fitted to the font before any line is drawn.
-        Call FontSize_CharHeight(fileStr, lineHeight)
+        Call FontSize_CharHeight(fontSizeText, lineHeight)
         Using sr As IO.StreamReader = New IO.StreamReader(WarePath)
             Dim fileContent As String = sr.ReadToEnd
             ' Splits at each CRLF, which ends every line that Add_Descriptors writes; the part
@@ -67,9 +67,8 @@ Public Class PrintBill
             fileContent = String.Empty
             For Each content In contentArr
                 mainPage.DrawString(content, tFont, Brushes.Black, wareNameFirstPointX, top)
-                Dim c As Integer = top + lineHeight
                 ' top is passed ByVal, so the caller's value stays unchanged.
-                top = c
+                top += lineHeight
             Next
             sr.Close()
             sr.Dispose()
@@ -109,8 +108,8 @@ Public Class PrintBill
             End If
         Next
     End Sub
-    Private Sub Point_Char_Assignment(ByVal fileStr As String)
-        Select Case CInt(fileStr)
+    Private Sub Point_Char_Assignment(ByVal fontSizeText As String)
+        Select Case CInt(fontSizeText)
             Case 8
                 maxChar = 34
             Case 9
@@ -145,9 +144,9 @@ Public Class PrintBill
         Dim resultString As New List(Of String)
         ' The classes allow comma, period, digits, A-Z and a-z. channel goes into the pattern raw,
         ' so regex characters in it change the match.
-        Dim val As String = "(\/)(" + channel + ")(\/\/)(\s*[\u002c\u002e\u0030-\u0039\u0041-\u005a\u0061-\u007a]*\s*([\u002c\u002e\u0030-\u0039\u0041-\u005a\u0061-\u007a]*)*\s*[\u002c\u002e\u0030-\u0039\u0041-\u005a\u0061-\u007a]+)(\/\/)"
+        Dim pattern As String = "(\/)(" + channel + ")(\/\/)(\s*[\u002c\u002e\u0030-\u0039\u0041-\u005a\u0061-\u007a]*\s*([\u002c\u002e\u0030-\u0039\u0041-\u005a\u0061-\u007a]*)*\s*[\u002c\u002e\u0030-\u0039\u0041-\u005a\u0061-\u007a]+)(\/\/)"
 
-        Dim mR As System.Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(OWarePath, val)
+        Dim mR As System.Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(OWarePath, pattern)
         If mR.Success Then
 
             Dim startNdEnd As List(Of Integer) = GetMaxCharString(mR, startIndex)
@@ -155,8 +154,7 @@ Public Class PrintBill
 
             Dim Str As String = wareNameFirstPointX
 
-            Dim message2Print As String = Str + whiteSpace
-            resultString.Add(message2Print)
+            resultString.Add(Str + whiteSpace)
         End If
         Return resultString
     End Function
@@ -207,7 +205,7 @@ Public Class PrintBill
 
         whiteSpace = "" ' we need to reset this.
         ' GetMaxChar just set maxChar to 100, so whiteSpace ends as 100 spaces.
-        MakeWhiteSpace(CInt(toBePrinted.Length), maxChar)
+        MakeWhiteSpace(toBePrinted.Length, maxChar)
 
 
     End Sub
@@ -216,8 +214,6 @@ Public Class PrintBill
                                 ByVal dealerName As String)
 
         GetMaxChar(Property_type.Starting_Point)
-        ' This local hides the field of the same name.
-        Dim totallyCriticalString As String = toPrint + brand + styleNo + qty + dealerName
 
         whiteSpace = "" ' we need to reset this.
 

@@ -114,7 +114,7 @@ Public Class Report
             ' CStr uses the current culture's short date format, not the pickers' dd-MMM-yyyy.
             ts.Text = "From: " & CStr(datefrom) & " To: " & CStr(dateto)
             ' The logon is set before VerifyDatabase and Refresh, which both use it.
-            rpt.SetDatabaseLogon(db.GetId(), CStr(db.GetPwd()))
+            rpt.SetDatabaseLogon(db.GetId(), db.GetPwd())
             rpt.VerifyDatabase()
             rpt.Refresh()
             CrystalReportViewer1.ReportSource = rpt
@@ -145,7 +145,7 @@ Public Class Report
             rpt.SetDataSource(ds)
             ts = rpt.ReportDefinition.ReportObjects.Item("txtdaterange")
             ts.Text = "From: " & CStr(datefrom) & " To: " & CStr(dateto)
-            rpt.SetDatabaseLogon(db.GetId(), CStr(db.GetPwd()))
+            rpt.SetDatabaseLogon(db.GetId(), db.GetPwd())
             rpt.VerifyDatabase()
             rpt.Refresh()
             CrystalReportViewer1.ReportSource = rpt
@@ -177,7 +177,7 @@ Public Class Report
                 ' row(8) indexes the columns of the typed SaleBill table in DataSet1, not the
                 ' select list, because Fill maps the result columns by name onto that existing
                 ' table. A null value adds nothing, and the rows after it still count.
-                If Not IsDBNull(row(8)) Then sumSale += CStr(row(8).ToString)
+                If Not IsDBNull(row(8)) Then sumSale += row(8).ToString
             Next
             con.Close()
         Catch ex As Exception
@@ -203,7 +203,7 @@ Public Class Report
             saleledger.OpenSubreport("Receipt_Ledger.rpt").SetDataSource(ds)
             Dim row As DataRow
             For Each row In ds.Tables("Receipt").Rows
-                If Not IsDBNull(row(2)) Then sumReceipt += CStr(row(2).ToString)
+                If Not IsDBNull(row(2)) Then sumReceipt += row(2).ToString
             Next
             con.Close()
         Catch ex As Exception
@@ -261,7 +261,7 @@ Public Class Report
             salepurchase.OpenSubreport("SalePurchase_Sale.rpt").SetDataSource(ds)
             Dim row As DataRow
             For Each row In ds.Tables("SaleBill").Rows
-                If Not IsDBNull(row(8)) Then sumSale += CStr(row(8).ToString)
+                If Not IsDBNull(row(8)) Then sumSale += row(8).ToString
             Next
             con.Close()
         Catch ex As Exception
@@ -288,7 +288,7 @@ Public Class Report
             For Each row In ds.Tables("PurchaseBill").Rows
                 ' row(4) is a position in the typed PurchaseBill table, not in the select list. A
                 ' null value adds nothing, as above.
-                If Not IsDBNull(row(4)) Then sumPurchase += CStr(row(4).ToString)
+                If Not IsDBNull(row(4)) Then sumPurchase += row(4).ToString
             Next
             con.Close()
         Catch ex As Exception

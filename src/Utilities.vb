@@ -555,7 +555,7 @@ Public Class Utilities
 
     Private Function ConvertHundreds(ByVal MyNumber)
 
-        Dim Right2 As String
+        Dim Result As String
 
         ' Exit if there is nothing to convert.
         If Val(MyNumber) = 0 Then Exit Function
@@ -564,17 +564,17 @@ Public Class Utilities
         MyNumber = Microsoft.VisualBasic.Right("000" & MyNumber, 3)
 
         If Microsoft.VisualBasic.Left(MyNumber, 1) <> "0" Then
-            Right2 = ConvertDigit(Microsoft.VisualBasic.Left(MyNumber, 1)) & " Hundred "
+            Result = ConvertDigit(Microsoft.VisualBasic.Left(MyNumber, 1)) & " Hundred "
         End If
 
         If Mid(MyNumber, 2, 1) <> "0" Then
-            Right2 = Right2 & ConvertTens(Mid(MyNumber, 2))
+            Result = Result & ConvertTens(Mid(MyNumber, 2))
         Else
-            Right2 = Right2 & ConvertDigit(Mid(MyNumber, 3))
+            Result = Result & ConvertDigit(Mid(MyNumber, 3))
         End If
 
 
-        ConvertHundreds = Trim(Right2)
+        ConvertHundreds = Trim(Result)
 
     End Function
 
