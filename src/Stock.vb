@@ -104,7 +104,8 @@ Public Class Stock
                 ' 5 give 200 × 5 / 105 = 9.52. The text boxes are converted implicitly, before the
                 ' Try; IsPagevalid lets only numbers through.
                 Dim vatamt As Double = (txtrate.Text * txtqty.Text * vat) / (100 + vat)
-                con = New OleDbConnection(uti.DBStr()) : cmd = New OleDbCommand("Insert into [PurchaseDetails](BillNo,BillDate,DealerName,GoodsName,Rate,Qty,Unit,VAT,VATAmt,Amount,SerialNo) values(@billno,@billdate,@dealer,@goods,@rate,@qty,@unit,@vat,@vatamt,@amt,@srno)", con)
+                Dim sql As String = "Insert into [PurchaseDetails](BillNo,BillDate,DealerName,GoodsName,Rate,Qty,Unit,VAT,VATAmt,Amount,SerialNo) values(@billno,@billdate,@dealer,@goods,@rate,@qty,@unit,@vat,@vatamt,@amt,@srno)"
+                con = New OleDbConnection(uti.DBStr()) : cmd = New OleDbCommand(sql, con)
                 ' Opening stock has no bill, date or dealer, so these columns are stored as null.
                 cmd.Parameters.Add("@billno", OleDbType.Integer).Value = DBNull.Value
                 cmd.Parameters.Add("@billdate", OleDbType.Date).Value = DBNull.Value
